@@ -200,6 +200,7 @@ Partial Class frmContatos
         '
         'dgv1
         '
+        Me.dgv1.AllowUserToAddRows = False
         Me.dgv1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.dgv1.BackgroundColor = System.Drawing.Color.RoyalBlue
