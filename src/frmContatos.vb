@@ -6,6 +6,7 @@ Imports System.IO
 Public Class frmContatos
 #Region "Variaveis Globais"
     Dim strLetter As String
+    Dim blnAll As Boolean
     ''' <summary>
     ''' Both files live in the program folder. Each line of the contacts file must be
     ''' "name,email,phone", with no comma inside a field, because lines are split on every comma.
@@ -62,7 +63,7 @@ Public Class frmContatos
 
         End Try
         ' The count a decides both the row count and whether the empty-letter message is shown. If
-        ' the file cannot be read, a stays 0 and the message is shown.
+        ' the file cannot be read, a stays 0, the grid is emptied and the message is shown.
         If a > 0 Then
             ' RowCount must be set before the loop so that Rows(i) exists for every index from 0
             ' to a - 1.
@@ -93,6 +94,7 @@ Public Class frmContatos
 
             End Try
         Else
+            Me.dgv1.RowCount = 0
             MessageBox.Show("Não existe contato para a letra selecionada. Grave o contato para esta letra .", "Erro")
         End If
     End Sub
@@ -102,15 +104,17 @@ Public Class frmContatos
 #End Region
 
     ''' <summary>
-    ''' Value n maps to the nth letter: 1 gives "A" and 26 gives "Z". Value 0 only sets the label.
-    ''' The full list is loaded by cbtnAll, because a prefix search for "ALL" would match only names
-    ''' starting with "ALL".
+    ''' Value n maps to the nth letter: 1 gives "A" and 26 gives "Z". Value 0 sets the label and,
+    ''' unless cbtnAll set it, loads the full list through cbtnAll, because a prefix search for "ALL"
+    ''' would match only names starting with "ALL".
     ''' </summary>
     Private Sub gtb1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles gtb1.ValueChanged
         Select Case gtb1.Value
             Case 0
                 Me.lblLetter.Text = "ALL"
-
+                If blnAll = False Then
+                    cbtnAll_ClickButtonArea(Me.cbtnAll, Nothing)
+                End If
             Case 1
                 Me.lblLetter.Text = "A"
                 AbrirArquivoTexto(strContatos)
@@ -197,7 +201,9 @@ Public Class frmContatos
     ''' whole contacts file is read twice: once to count the lines, once to fill that many rows.
     ''' </summary>
     Private Sub cbtnAll_ClickButtonArea(ByVal Sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cbtnAll.ClickButtonArea
+        blnAll = True
         Me.gtb1.Value = 0
+        blnAll = False
         Dim LineCount As Integer = 0
         Dim a As Integer = 0
         Me.dgv1.SelectAll()

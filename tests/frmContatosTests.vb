@@ -61,11 +61,11 @@ Public Class frmContatosTests
     End Sub
 
     <Fact>
-    Public Sub LetterWithoutContactShowsMessageAndKeepsTheList()
+    Public Sub LetterWithoutContactShowsMessageAndEmptiesTheList()
         File.WriteAllLines(strContatos, {"Bruno,bruno@x.com,222"})
         Clicar(frm, "cbtnB")
         Assert.Equal({"Erro"}, Clicar(frm, "cbtnZ"))
-        Assert.Equal({"Bruno,bruno@x.com,222"}, Grade())
+        Assert.Empty(Grade())
     End Sub
 
     <Fact>
