@@ -139,8 +139,8 @@ Partial Class frmContatos
         Me.cbtnAll = New CButtonLib.CButton
         Me.gtb1 = New gTrackBar.gTrackBar
         Me.cbtnAddContact = New CButtonLib.CButton
-        Me.ColLastName = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.ColFirstName = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ColName = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ColEmail = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ColPhoneNumber = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.pnlMain.SuspendLayout()
         CType(Me.dgv1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -206,7 +206,7 @@ Partial Class frmContatos
         Me.dgv1.BackgroundColor = System.Drawing.Color.RoyalBlue
         Me.dgv1.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.Raised
         Me.dgv1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgv1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ColLastName, Me.ColFirstName, Me.ColPhoneNumber})
+        Me.dgv1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ColName, Me.ColEmail, Me.ColPhoneNumber})
         Me.dgv1.Location = New System.Drawing.Point(3, 133)
         Me.dgv1.MultiSelect = False
         Me.dgv1.Name = "dgv1"
@@ -1518,23 +1518,23 @@ Partial Class frmContatos
         Me.cbtnAddContact.TextSmoothingMode = System.Drawing.Text.TextRenderingHint.ClearTypeGridFit
         Me.cbtnAddContact.UseMnemonic = True
         '
-        'ColLastName
+        'ColName
         '
-        Me.ColLastName.FillWeight = 207.0!
-        Me.ColLastName.HeaderText = "Nome"
-        Me.ColLastName.MinimumWidth = 207
-        Me.ColLastName.Name = "ColLastName"
-        Me.ColLastName.ReadOnly = True
-        Me.ColLastName.Width = 207
+        Me.ColName.FillWeight = 207.0!
+        Me.ColName.HeaderText = "Nome"
+        Me.ColName.MinimumWidth = 207
+        Me.ColName.Name = "ColName"
+        Me.ColName.ReadOnly = True
+        Me.ColName.Width = 207
         '
-        'ColFirstName
+        'ColEmail
         '
-        Me.ColFirstName.FillWeight = 207.0!
-        Me.ColFirstName.HeaderText = "Email"
-        Me.ColFirstName.MinimumWidth = 207
-        Me.ColFirstName.Name = "ColFirstName"
-        Me.ColFirstName.ReadOnly = True
-        Me.ColFirstName.Width = 207
+        Me.ColEmail.FillWeight = 207.0!
+        Me.ColEmail.HeaderText = "Email"
+        Me.ColEmail.MinimumWidth = 207
+        Me.ColEmail.Name = "ColEmail"
+        Me.ColEmail.ReadOnly = True
+        Me.ColEmail.Width = 207
         '
         'ColPhoneNumber
         '
@@ -1596,8 +1596,8 @@ Partial Class frmContatos
     Friend WithEvents lblLetter As System.Windows.Forms.Label
     Friend WithEvents dgv1 As System.Windows.Forms.DataGridView
     Friend WithEvents cbtnAddContact As CButtonLib.CButton
-    Friend WithEvents ColLastName As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents ColFirstName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColEmail As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ColPhoneNumber As System.Windows.Forms.DataGridViewTextBoxColumn
 
 End Class
