@@ -23,7 +23,7 @@ Public Class frmContatos
     ''' </summary>
     Private Sub AbrirArquivoTexto(ByVal fname As String)
         Dim LineCount As Integer = 0
-        Dim a As Integer = 0
+        Dim intCount As Integer = 0
 
         ' The writer below opens the temp file in append mode. Without this delete and recreate,
         ' matches from the previous letter would stay in the file and shift every row.
@@ -48,7 +48,7 @@ Public Class frmContatos
                 arr = line.Split(",")
                 ' StartsWith is case-sensitive, so a name typed as "ana" is not listed under "A".
                 If arr(0).StartsWith(Me.lblLetter.Text) = True Then
-                    a = a + 1
+                    intCount = intCount + 1
                     sw.WriteLine(line)
                 Else
 
@@ -62,18 +62,18 @@ Public Class frmContatos
         Catch ex As Exception
 
         End Try
-        ' The count a decides both the row count and whether the empty-letter message is shown. If
-        ' the file cannot be read, a stays 0, the grid is emptied and the message is shown.
-        If a > 0 Then
+        ' intCount decides both the row count and whether the empty-letter message is shown. If
+        ' the file cannot be read, intCount stays 0, the grid is emptied and the message is shown.
+        If intCount > 0 Then
             ' RowCount must be set before the loop so that Rows(i) exists for every index from 0
-            ' to a - 1.
-            Me.dgv1.RowCount = a
+            ' to intCount - 1.
+            Me.dgv1.RowCount = intCount
             Try
                 Dim sr As StreamReader = File.OpenText(strTemp)
                 Dim arr() As String
                 Dim line As String
                 line = sr.ReadLine
-                ' The temp file holds exactly a lines, one per grid row. That makes this prefix
+                ' The temp file holds exactly intCount lines, one per grid row. That makes this prefix
                 ' check always true here. For example, 3 names starting with "B" give rows 0 to 2.
                 For i = 0 To Me.dgv1.RowCount - 1
                     arr = line.Split(",")
@@ -205,7 +205,7 @@ Public Class frmContatos
         Me.gtb1.Value = 0
         blnAll = False
         Dim LineCount As Integer = 0
-        Dim a As Integer = 0
+        Dim intCount As Integer = 0
         Me.dgv1.SelectAll()
         Me.dgv1.ClearSelection()
 
@@ -216,17 +216,17 @@ Public Class frmContatos
 
             line = sr.ReadLine
             Do Until line Is Nothing
-                a = a + 1
+                intCount = intCount + 1
                 line = sr.ReadLine
             Loop
             ' If the count pass fails, for example because the file is missing, its error is
-            ' swallowed and a stays 0. The grid is then emptied instead of showing an error.
+            ' swallowed and intCount stays 0. The grid is then emptied instead of showing an error.
             file.Close()
         Catch ex As Exception
 
         End Try
 
-        Me.dgv1.RowCount = a
+        Me.dgv1.RowCount = intCount
 
 
         Try
