@@ -5,7 +5,6 @@ Imports System.IO
 ''' </summary>
 Public Class frmContatos
 #Region "Variaveis Globais"
-    Dim strLetter As String
     Dim blnAll As Boolean
     ''' <summary>
     ''' Both files live in the program folder. Each line of the contacts file must be
@@ -22,7 +21,6 @@ Public Class frmContatos
     ''' counts them. Pass two sizes the grid to that count and fills it from the temp file.
     ''' </summary>
     Private Sub AbrirArquivoTexto(ByVal fname As String)
-        Dim LineCount As Integer = 0
         Dim intCount As Integer = 0
 
         ' The writer below opens the temp file in append mode. Without this delete and recreate,
@@ -50,8 +48,6 @@ Public Class frmContatos
                 If arr(0).StartsWith(Me.lblLetter.Text) = True Then
                     intCount = intCount + 1
                     sw.WriteLine(line)
-                Else
-
                 End If
                 line = sr.ReadLine
             Loop
@@ -82,8 +78,6 @@ Public Class frmContatos
                         Me.dgv1.Rows(i).Cells(1).Value = arr(1)
                         Me.dgv1.Rows(i).Cells(2).Value = arr(2)
                         Me.dgv1.Update()
-                    Else
-
                     End If
                     line = sr.ReadLine
 
@@ -204,7 +198,6 @@ Public Class frmContatos
         blnAll = True
         Me.gtb1.Value = 0
         blnAll = False
-        Dim LineCount As Integer = 0
         Dim intCount As Integer = 0
         Me.dgv1.SelectAll()
         Me.dgv1.ClearSelection()
